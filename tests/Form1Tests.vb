@@ -78,9 +78,12 @@ Public Class Form1Tests
 
     <Theory, InlineData(False), InlineData(True)>
     Public Sub StopZeroesAndKeepsTheStatus(ByVal fromMenu As Boolean)
+        AddHandler form.Timer.Tick, Sub()
+                                        If form.timelbl.Text <> "10" Then Exit Sub
+                                        If fromMenu Then form.MenuItem3.PerformClick() Else form.Button1.PerformClick()
+                                    End Sub
         Start("1", False)
-        PumpUntil(Function() form.timelbl.Text = "10")
-        If fromMenu Then form.MenuItem3.PerformClick() Else form.Button1.PerformClick()
+        PumpUntil(Function() Not form.Timer.Enabled)
 
         Assert.False(form.Timer.Enabled)
         Assert.Equal(0, form.ProgressBar.Maximum)
