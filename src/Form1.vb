@@ -15,8 +15,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub startstopbutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles startstopbutton.Click
-        ' "▼" is the combo box's starting text, so it means no time has been chosen yet.
-        If ComboBox1.Text = "▼" Then
+        ' "▼", the combo box's starting text, an empty or other non-numeric text, and a time under
+        ' one second mean no time has been chosen yet.
+        If Not IsNumeric(ComboBox1.Text) OrElse CDbl(ComboBox1.Text) * 60 < 1 Then
             MessageBox.Show("時間を設定してください。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
@@ -68,7 +69,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
-        If ComboBox1.Text = "▼" Then
+        If Not IsNumeric(ComboBox1.Text) OrElse CDbl(ComboBox1.Text) * 60 < 1 Then
             MessageBox.Show("時間を設定してください。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If

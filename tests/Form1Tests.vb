@@ -44,9 +44,12 @@ Public Class Form1Tests
 
     <Theory, InlineData(False), InlineData(True)>
     Public Sub StartNeedsMinutesThenSetsTheCountdown(ByVal fromMenu As Boolean)
-        Start("▼", fromMenu)
-        Assert.Equal({"時間を設定してください。"}, boxes)
-        Assert.False(form.Timer.Enabled)
+        For Each minutes As String In {"▼", "", "ラーメン", "0"}
+            Start(minutes, fromMenu)
+            Assert.Equal({"時間を設定してください。"}, boxes)
+            Assert.False(form.Timer.Enabled)
+            boxes.Clear()
+        Next
 
         Start("3", fromMenu)
         Assert.Equal(180, form.ProgressBar.Maximum)
